@@ -102,10 +102,13 @@ Public Class DialogTests
         Dim dia As New clsDia_商品選択(Nothing)
 
         Show(dia, Sub(form)
+                      form.btn_plus02.PerformClick()
                       form.btn_R1.PerformClick()
                       Assert.Equal(SECOND_PAGE, ListedNames(form))
+                      Assert.Equal("0", form.Txt_数量02.Text)
                       form.btn_L1.PerformClick()
                       Assert.Equal(FIRST_PAGE, ListedNames(form))
+                      Assert.Equal("1", form.Txt_数量02.Text)
                       form.btn_閉じる.PerformClick()
                   End Sub)
     End Sub
@@ -132,6 +135,8 @@ Public Class DialogTests
                       form.btn_ITEM02.PerformClick()
                       Assert.Equal("1", form.Txt_数量02.Text)
                       Assert.Equal(Color.Aqua, form.btn_ITEM02.BackColor)
+                      form.btn_plus02.PerformClick()
+                      Assert.Equal("2", form.Txt_数量02.Text)
                       form.btn_ITEM04.PerformClick()
                       form.btn_ITEM04.PerformClick()
                       Assert.Equal("0", form.Txt_数量04.Text)
@@ -183,8 +188,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub F9_RefillsTheProductTableWithEverySelectedProduct()
-        Dim ds As DataSet = Nothing
-        Dim dia As New clsDia_商品選択(ds)
+        Dim dia As New clsDia_商品選択(New DataSet("Given"))
 
         Show(dia, Sub(form)
                       form.btn_ITEM01.PerformClick()
@@ -194,8 +198,7 @@ Public Class DialogTests
                   End Sub)
 
         Assert.True(dia.確定)
-        Assert.Same(ds, dia.ds選択商品)
-        Dim rows As DataRowCollection = ds.Tables("商品").Rows
+        Dim rows As DataRowCollection = dia.ds選択商品.Tables("商品").Rows
         Assert.Equal(2, rows.Count)
         Assert.Equal(New Object() {101, "ブレンドコーヒー", "ブレンド", 400.0, 1}, rows(0).ItemArray)
         Assert.Equal(New Object() {114, "本日のケーキ", "ケーキ", 0.0, 5}, rows(1).ItemArray)
