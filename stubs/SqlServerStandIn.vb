@@ -131,77 +131,56 @@ Module SqlServerStandIn
         Dim intHeaders As Integer = BitConverter.ToInt32(message, 0)
         Dim strSql As String = Encoding.Unicode.GetString(message, intHeaders, message.Length - intHeaders)
 
-        Try
-            Using cmd As SqliteCommand = db.CreateCommand()
-                cmd.CommandText = strSql
-                Using reader As SqliteDataReader = cmd.ExecuteReader()
-                    If reader.FieldCount = 0 Then
-                        WriteDone(w, &H10, 0, reader.RecordsAffected)
-                        Return reply.ToArray()
-                    End If
+        Using cmd As SqliteCommand = db.CreateCommand()
+            cmd.CommandText = strSql
+            Using reader As SqliteDataReader = cmd.ExecuteReader()
+                ' COLMETADATA
+                Dim types(reader.FieldCount - 1) As Byte
+                w.Write(CByte(&H81))
+                w.Write(CUShort(reader.FieldCount))
+                For i As Integer = 0 To reader.FieldCount - 1
+                    types(i) = ColumnType(reader.GetDataTypeName(i))
+                    w.Write(0UI)            'UserType
+                    w.Write(CUShort(1))     'Flags: nullable
+                    w.Write(types(i))
+                    Select Case types(i)
+                        Case &H26 : w.Write(CByte(4))
+                        Case &H6D : w.Write(CByte(8))
+                        Case Else
+                            w.Write(CUShort(8000))
+                            w.Write(New Byte() {&H9, &H4, &HD0, 0, &H34})   'SQL_Latin1_General_CP1_CI_AS
+                    End Select
+                    WriteBVarChar(w, reader.GetName(i))
+                Next
 
-                    ' COLMETADATA
-                    Dim types(reader.FieldCount - 1) As Byte
-                    w.Write(CByte(&H81))
-                    w.Write(CUShort(reader.FieldCount))
+                ' ROW
+                Dim lngRows As Long = 0
+                Do While reader.Read()
+                    w.Write(CByte(&HD1))
                     For i As Integer = 0 To reader.FieldCount - 1
-                        types(i) = ColumnType(reader.GetDataTypeName(i))
-                        w.Write(0UI)            'UserType
-                        w.Write(CUShort(1))     'Flags: nullable
-                        w.Write(types(i))
+                        Dim blnNull As Boolean = reader.IsDBNull(i)
                         Select Case types(i)
-                            Case &H26 : w.Write(CByte(4))
-                            Case &H6D : w.Write(CByte(8))
+                            Case &H26
+                                w.Write(CByte(If(blnNull, 0, 4)))
+                                If Not blnNull Then w.Write(CInt(reader.GetInt64(i)))
+                            Case &H6D
+                                w.Write(CByte(If(blnNull, 0, 8)))
+                                If Not blnNull Then w.Write(reader.GetDouble(i))
                             Case Else
-                                w.Write(CUShort(8000))
-                                w.Write(New Byte() {&H9, &H4, &HD0, 0, &H34})   'SQL_Latin1_General_CP1_CI_AS
+                                If blnNull Then
+                                    w.Write(&HFFFFUS)
+                                Else
+                                    Dim text As Byte() = Encoding.Unicode.GetBytes(reader.GetString(i))
+                                    w.Write(CUShort(text.Length))
+                                    w.Write(text)
+                                End If
                         End Select
-                        WriteBVarChar(w, reader.GetName(i))
                     Next
-
-                    ' ROW
-                    Dim lngRows As Long = 0
-                    Do While reader.Read()
-                        w.Write(CByte(&HD1))
-                        For i As Integer = 0 To reader.FieldCount - 1
-                            Dim blnNull As Boolean = reader.IsDBNull(i)
-                            Select Case types(i)
-                                Case &H26
-                                    w.Write(CByte(If(blnNull, 0, 4)))
-                                    If Not blnNull Then w.Write(CInt(reader.GetInt64(i)))
-                                Case &H6D
-                                    w.Write(CByte(If(blnNull, 0, 8)))
-                                    If Not blnNull Then w.Write(reader.GetDouble(i))
-                                Case Else
-                                    If blnNull Then
-                                        w.Write(&HFFFFUS)
-                                    Else
-                                        Dim text As Byte() = Encoding.Unicode.GetBytes(reader.GetString(i))
-                                        w.Write(CUShort(text.Length))
-                                        w.Write(text)
-                                    End If
-                            End Select
-                        Next
-                        lngRows += 1
-                    Loop
-                    WriteDone(w, &H10, &HC1, lngRows)
-                End Using
+                    lngRows += 1
+                Loop
+                WriteDone(w, &H10, &HC1, lngRows)
             End Using
-        Catch ex As SqliteException
-            ' ERROR token, then DONE with the error bit
-            reply.SetLength(0)
-            Dim err As New MemoryStream
-            Dim errWriter As New BinaryWriter(err)
-            errWriter.Write(50000)
-            errWriter.Write(New Byte() {1, 16})
-            errWriter.Write(CUShort(ex.Message.Length))
-            errWriter.Write(Encoding.Unicode.GetBytes(ex.Message))
-            WriteBVarChar(errWriter, "SQL Server stand-in")
-            WriteBVarChar(errWriter, "")
-            errWriter.Write(1)
-            WriteToken(w, &HAA, err.ToArray())
-            WriteDone(w, 2, 0, 0)
-        End Try
+        End Using
         Return reply.ToArray()
 
     End Function
