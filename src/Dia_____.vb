@@ -50,8 +50,8 @@ Friend Class Dia_商品選択
 #Region " [ CONST ] "
 
     ''' <summary>
-    ''' This is the capacity of arr商品, not the page size. The page size of 10 is fixed by the ten
-    ''' rows of controls.
+    ''' This is the starting capacity of arr商品, not the page size; Set_Data grows the array when more
+    ''' rows come. The page size of 10 is fixed by the ten rows of controls.
     ''' </summary>
     Const LNG_MAX_PRODUCT As Integer = 101
 
@@ -216,51 +216,59 @@ Friend Class Dia_商品選択
 
         dbcon.Open()
 
-        'DBに対するSQLコマンドの作成
-        Command = New SqlCommand(SQL文, dbcon)
-        dataRead = Command.ExecuteReader()
-        Command.Dispose()
+        Try
+            'DBに対するSQLコマンドの作成
+            Command = New SqlCommand(SQL文, dbcon)
+            dataRead = Command.ExecuteReader()
+            Command.Dispose()
 
-        ' The array is reallocated, so every flag and quantity starts from its default before the
-        ' rows are copied in.
-        m_Local.initalize()
+            ' The array is reallocated, so every flag and quantity starts from its default before the
+            ' rows are copied in.
+            m_Local.initalize()
 
-        m_Local.int商品件数 = 0
+            m_Local.int商品件数 = 0
 
-        Do While dataRead.Read()
+            Do While dataRead.Read()
 
-            ' This is a direct conversion without ToString, so a NULL product code throws here.
-            m_Local.arr商品(m_Local.int商品件数).int商品CD = dataRead("商品CD")
+                ' The array doubles when the rows outnumber its slots.
+                If m_Local.int商品件数 > m_Local.arr商品.GetUpperBound(0) Then
+                    ReDim Preserve m_Local.arr商品(m_Local.int商品件数 * 2)
+                End If
 
-            m_Local.arr商品(m_Local.int商品件数).str商品名 = dataRead("商品名").ToString
+                ' This is a direct conversion without ToString, so a NULL product code throws here.
+                m_Local.arr商品(m_Local.int商品件数).int商品CD = dataRead("商品CD")
 
-            m_Local.arr商品(m_Local.int商品件数).str略称 = dataRead("略称").ToString
+                m_Local.arr商品(m_Local.int商品件数).str商品名 = dataRead("商品名").ToString
 
-            ' Val of the text of a NULL column is Val(""), which is 0.
-            m_Local.arr商品(m_Local.int商品件数).dbl単価 = Val(dataRead("販売単価").ToString)
+                m_Local.arr商品(m_Local.int商品件数).str略称 = dataRead("略称").ToString
 
-            m_Local.arr商品(m_Local.int商品件数).int商品分類 = Val(dataRead("商品分類CD1").ToString)
+                ' Val of the text of a NULL column is Val(""), which is 0.
+                m_Local.arr商品(m_Local.int商品件数).dbl単価 = Val(dataRead("販売単価").ToString)
 
-            ' A product counts as already selected when the caller's table holds a row with its
-            ' code. Only the flag is restored here; the quantity stays 0.
-            rows = m_Local.ds選択商品.Tables("商品").Select("商品CD=" & dataRead("商品CD"))
+                m_Local.arr商品(m_Local.int商品件数).int商品分類 = Val(dataRead("商品分類CD1").ToString)
 
-            ' Select returns an empty array when nothing matches, and GetUpperBound(0) of an empty
-            ' array is -1.
-            If rows.GetUpperBound(0) > -1 Then
-                '選択されている
-                m_Local.arr商品(m_Local.int商品件数).blnSelected = True
-            Else
-                m_Local.arr商品(m_Local.int商品件数).blnSelected = False
-            End If
+                ' A product counts as already selected when the caller's table holds a row with its
+                ' code. Only the flag is restored here; the quantity stays 0.
+                rows = m_Local.ds選択商品.Tables("商品").Select("商品CD=" & dataRead("商品CD"))
 
-            m_Local.int商品件数 += 1
+                ' Select returns an empty array when nothing matches, and GetUpperBound(0) of an empty
+                ' array is -1.
+                If rows.GetUpperBound(0) > -1 Then
+                    '選択されている
+                    m_Local.arr商品(m_Local.int商品件数).blnSelected = True
+                Else
+                    m_Local.arr商品(m_Local.int商品件数).blnSelected = False
+                End If
 
-        Loop
+                m_Local.int商品件数 += 1
 
-        'データベースのクローズ
-        dataRead.Close()
-        dbcon.Close()
+            Loop
+
+            'データベースのクローズ
+            dataRead.Close()
+        Finally
+            dbcon.Close()
+        End Try
 
     End Sub
 

@@ -90,8 +90,8 @@ Public Class clsDia_商品選択
 
         ' データセットの構造だけ作成しておく
         If ds Is Nothing Then
-            ' This schema is built only when ds is Nothing; a dataset passed in is left
-            ' untouched.
+            ' This schema is built only when ds is Nothing; a dataset passed in is held as it
+            ' is.
             m_Local.ds選択商品 = New System.Data.DataSet("RetData")
             With m_Local.ds選択商品.Tables.Add("商品")
                 .Columns.Add("商品CD", System.Type.GetType("System.Int32"))
@@ -105,6 +105,8 @@ Public Class clsDia_商品選択
             ' dataset. After a confirmed ShowDialog, read ds選択商品, since the held reference may
             ' then be replaced.
             ds = m_Local.ds選択商品
+        Else
+            m_Local.ds選択商品 = ds
         End If
     End Sub
 

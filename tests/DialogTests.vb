@@ -11,7 +11,8 @@ Public Class DialogTests
     ''' <summary>
     ''' Shows the wrapper's dialog and runs steps on it once it is open; the steps must close it.
     ''' </summary>
-    Private Function Show(ByVal dia As clsDia_商品選択, ByVal steps As Action(Of Dia_商品選択)) As Dia_商品選択
+    Private Function Show(ByVal dia As clsDia_商品選択, ByVal steps As Action(Of Dia_商品選択),
+                          Optional ByVal strConnectionVariable As String = "PELNOTRA_CONNECTION") As Dia_商品選択
 
         Dim shown As Dia_商品選択 = Nothing
         Dim failure As Exception = Nothing
@@ -34,7 +35,7 @@ Public Class DialogTests
                  End Sub
         AddHandler Application.Idle, onIdle
 
-        dia.ConnectionString = Environment.GetEnvironmentVariable("PELNOTRA_CONNECTION")
+        dia.ConnectionString = Environment.GetEnvironmentVariable(strConnectionVariable)
         dia.ShowDialog()
         If failure IsNot Nothing Then Throw failure
         Return shown
@@ -75,6 +76,7 @@ Public Class DialogTests
         Dim held As DataSet = given
         Dim other As New clsDia_商品選択(held)
         Assert.Same(given, held)
+        Assert.Same(given, other.ds選択商品)
         Assert.Empty(given.Tables)
     End Sub
 
@@ -95,6 +97,16 @@ Public Class DialogTests
                       Assert.Equal(Color.Transparent, form.btn_ITEM01.BackColor)
                       form.btn_閉じる.PerformClick()
                   End Sub)
+
+        ' More products than the 101 slots that the dialog starts with: all are listed.
+        Show(New clsDia_商品選択(Nothing), Sub(form)
+                                              Assert.Equal(10, ListedNames(form).Length)
+                                              For i As Integer = 1 To 10
+                                                  form.btn_R1.PerformClick()
+                                              Next
+                                              Assert.Equal({"商品101", "商品102", "商品103", "商品104", "商品105"}, ListedNames(form))
+                                              form.btn_閉じる.PerformClick()
+                                          End Sub, "PELNOTRA_CONNECTION_105")
     End Sub
 
     <Fact>
@@ -188,7 +200,7 @@ Public Class DialogTests
 
     <Fact>
     Public Sub F9_RefillsTheProductTableWithEverySelectedProduct()
-        Dim dia As New clsDia_商品選択(New DataSet("Given"))
+        Dim dia As New clsDia_商品選択(Nothing)
 
         Show(dia, Sub(form)
                       form.btn_ITEM01.PerformClick()
