@@ -90,8 +90,7 @@ Public Class clsDia_商品選択
 
         ' データセットの構造だけ作成しておく
         If ds Is Nothing Then
-            ' This schema is built only when ds is Nothing; a dataset passed in is held as it
-            ' is.
+            ' This schema is built only when ds is Nothing; a dataset passed in is held as it is.
             m_Local.ds選択商品 = New System.Data.DataSet("RetData")
             With m_Local.ds選択商品.Tables.Add("商品")
                 .Columns.Add("商品CD", System.Type.GetType("System.Int32"))
