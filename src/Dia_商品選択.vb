@@ -196,7 +196,6 @@ Friend Class Dia_商品選択
     Private Sub Set_Data()
 
         Dim SQL文 As String = ""
-        Dim strMsg(4) As String
         Dim Command As SqlCommand
         Dim dbcon As SqlConnection
         Dim dataRead As SqlDataReader
@@ -344,7 +343,7 @@ Friend Class Dia_商品選択
                 Dim int_key As Integer = m_Local.intStartPos + int
 
                 ' Set_商品名 takes a 1-based slot number, while Set_数量 takes the 0-based one.
-                Call Set_商品名(int + 1, Space(1) & m_Local.arr商品(int_key).str商品名.ToString, m_Local.arr商品(int_key).blnSelected)
+                Call Set_商品名(int + 1, Space(1) & m_Local.arr商品(int_key).str商品名, m_Local.arr商品(int_key).blnSelected)
                 Call Set_数量(int, m_Local.arr商品(int_key).int数量)
 
             End If
@@ -486,8 +485,7 @@ Friend Class Dia_商品選択
     Private Sub btn_Order_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Order.Click
 
         ' The caller's own table is cleared and refilled, so rows it held before are replaced.
-        Dim ds選択商品 As DataTable = m_Local.ds選択商品.Tables("商品")
-        With ds選択商品
+        With m_Local.ds選択商品.Tables("商品")
             .Rows.Clear()
             Dim 商品 As STRUCT_PRODUCTS
 
