@@ -631,14 +631,14 @@ Friend Class Dia_商品選択
 
 #End Region
 
-#Region " [ イベント - btn_Minus01_Click] "
+#Region " [ イベント - btn_minus_Click ]"
 
     '==============================================================================
-    ' イベント - btn_minus01_Click
+    ' イベント - btn_minus_Click
     '★★注意★★
     '★★注意★★
     '==============================================================================
-    Private Sub btn_minus01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_minus01.Click, btn_minus02.Click, _
+    Private Sub btn_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_minus01.Click, btn_minus02.Click, _
                                                                                                     btn_minus03.Click, btn_minus04.Click, _
                                                                                                     btn_minus05.Click, btn_minus06.Click, _
                                                                                                     btn_minus07.Click, btn_minus08.Click, _
